@@ -1,0 +1,39 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs each test in a process of its own: PelviRel starts there as its user starts it, and the
+''' test then drives its windows. Prints "N passed, N failed" and exits 1 when a test failed.
+''' </summary>
+Module Runner
+
+    Function Main(args As String()) As Integer
+        Dim tests = GetType(Jobs).GetMethods(BindingFlags.Public Or BindingFlags.Static Or BindingFlags.DeclaredOnly)
+        If args.Length = 1 Then Environment.Exit(RunOne(tests.Single(Function(t) t.Name = args(0))))
+        Dim passed = 0, failed = 0
+        Dim self = Process.GetCurrentProcess().MainModule.FileName
+        For Each test In tests.Where(Function(t) args.Length = 0 OrElse args.Contains(t.Name))
+            Dim child = Process.Start(New ProcessStartInfo(self, """" & Assembly.GetEntryAssembly().Location & """ " & test.Name) With {.UseShellExecute = False})
+            Dim ok = child.WaitForExit(90000) AndAlso child.ExitCode = 0
+            If Not child.HasExited Then child.Kill()
+            Console.WriteLine(If(ok, "PASS ", "FAIL ") & test.Name)
+            If ok Then passed += 1 Else failed += 1
+        Next
+        Console.WriteLine(passed & " passed, " & failed & " failed")
+        Return If(failed = 0, 0, 1)
+    End Function
+
+    Private Function RunOne(test As MethodInfo) As Integer
+        Try
+            App.Start()
+            test.Invoke(Nothing, Nothing)
+            Return 0
+        Catch ex As Exception
+            Console.WriteLine(If(ex.InnerException, ex))
+            Return 1
+        Finally
+            Console.Out.Flush()
+        End Try
+    End Function
+
+End Module
