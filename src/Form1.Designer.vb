@@ -501,6 +501,7 @@ Partial Class Form1
         '
         'RichTextBox1
         '
+        Me.RichTextBox1.ContextMenu = Me.ContextMenu1
         Me.RichTextBox1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.RichTextBox1.Location = New System.Drawing.Point(0, 104)
         Me.RichTextBox1.Name = "RichTextBox1"

@@ -33,4 +33,29 @@ Public Class Jobs
         Check(Function() Not about.Visible, "the About box closed")
     End Sub
 
+    ''' <summary>Job 19: a right-click in the editor shows ContextMenu1; its items act on the editor's text.</summary>
+    Public Shared Sub RightClickMenuActsOnTheEditor()
+        Type("abc")
+        Dim menu = Ui(Function() Text.ContextMenu)
+        Dim shown = False
+        Ui(Sub() AddHandler menu.Popup, Sub() shown = True)
+        Keys("click 3")
+        Wait(Function() shown, "the menu shown by a right-click")
+        Keys("key Escape")
+        Dim choose = Sub(item As String) Ui(Sub() menu.MenuItems.Cast(Of MenuItem)().First(Function(i) i.Text = item).PerformClick())
+        choose("Undo")
+        Check(Function() Text.Text = "", "the typing undone")
+        Type("abc")
+        choose("Select All")
+        Check(Function() Text.SelectionLength = 3, "all selected")
+        choose("Copy")
+        Ui(Sub() Text.Select(3, 0))
+        choose("Paste")
+        ' Mono's RichTextBox ends pasted rich text with a line break of its own.
+        Check(Function() Text.Text.TrimEnd() = "abcabc", "the copy pasted")
+        Ui(Sub() Text.Select(0, 3))
+        choose("Cut")
+        Check(Function() Text.Text.TrimEnd() = "abc", "the selection cut")
+    End Sub
+
 End Class
