@@ -92,6 +92,7 @@ Partial Class Form2
         '
         'Button3
         '
+        Me.Button3.Enabled = False
         Me.Button3.Location = New System.Drawing.Point(319, 50)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(75, 38)
@@ -101,6 +102,7 @@ Partial Class Form2
         '
         'Button4
         '
+        Me.Button4.Enabled = False
         Me.Button4.Location = New System.Drawing.Point(319, 94)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(76, 46)

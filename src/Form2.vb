@@ -33,11 +33,12 @@ Public Class Form2
                 ' so overlapping matches are found: "aa" in "aaa" is found at 0, then at 1.
                 cursorPosition = Form1.RichTextBox1.SelectionStart + 1           'SET CURSOR POSITION AT CHAR AFTER THE FOUND TEXT
             Else
-                DialogResult = MessageBox.Show("7Notepad Cannot find: """ & _
+                ' A local answer: setting the form's DialogResult would close this modal dialog.
+                Dim answer As DialogResult = MessageBox.Show("7Notepad Cannot find: """ & _
                                 TextBoxX1.Text & """ - Do You Want to start the search from the beginning?", _
                                  "Text Not Found", MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk)
 
-                If DialogResult = Windows.Forms.DialogResult.Yes Then
+                If answer = Windows.Forms.DialogResult.Yes Then
                     ' This only resets the start point; the search itself runs on the next Find
                     ' Next click.
                     cursorPosition = 0
@@ -71,6 +72,7 @@ Public Class Form2
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim intFoundAt As Integer
         Dim countOccurances As Integer = 0
+        Cancel = False   'A CANCEL THAT CLOSED THE DIALOG BEFORE MUST NOT STOP THIS RUN
         Form1.RichTextBox1.SelectionStart = 0  'GO TO FIRST CHAR IN TEXTBOX
 
         Do

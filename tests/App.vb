@@ -97,16 +97,36 @@ Module App
         Ui(Sub() Application.DoEvents())
     End Sub
 
+    ''' <summary>Closes the dialog with this title by its button, and waits until it has closed.</summary>
     Sub Answer(title As String, button As String)
-        Press(Dialog(title), button)
+        Dim d = Dialog(title)
+        Press(d, button)
+        Wait(Function() Ui(Function() Not d.Visible), title & " closed")
     End Sub
 
     ''' <summary>Fills in a file dialog's name field and presses its OK button (Save or Open).</summary>
     Sub FileName(title As String, path As String, button As String)
         Dim d = Dialog(title)
         Ui(Sub() All(d).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path)
-        Press(d, button)
+        Answer(title, button)
     End Sub
+
+    ''' <summary>Sets the text of the dialog's text box with this name.</summary>
+    Sub Fill(dialog As Form, box As String, value As String)
+        Ui(Sub() Find(dialog, box).Text = value)
+    End Sub
+
+    ''' <summary>Answers an InputBox: types the value into it and presses OK.</summary>
+    Sub Input(title As String, value As String)
+        Dim d = Dialog(title)
+        Ui(Sub() All(d).OfType(Of TextBox)().First().Text = value)
+        Answer(title, "OK")
+    End Sub
+
+    ''' <summary>The text that a message box shows (Mono draws it, so it is read from the box's fields).</summary>
+    Function Message(box As Form) As String
+        Return String.Join(" ", box.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) f.GetValue(box)))
+    End Function
 
     Function Closed(title As String) As Boolean
         Return Ui(Function() Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Text = title AndAlso f.Visible))

@@ -58,4 +58,88 @@ Public Class Jobs
         Check(Function() Text.Text.TrimEnd() = "abc", "the selection cut")
     End Sub
 
+    ''' <summary>Job 12: Find selects the first match and keeps its text for Replace; absent text selects nothing.</summary>
+    Public Shared Sub FindSelectsTheFirstMatchForReplace()
+        Type("one two two")
+        Choose("Edit")
+        Choose("Find")
+        Input("Search...", "six")
+        Check(Function() Text.SelectionStart = 11 AndAlso Text.SelectionLength = 0, "the selection unchanged")
+        Keys("key ctrl+f")
+        Input("Search...", "two")
+        Check(Function() Text.SelectionStart = 4 AndAlso Text.SelectionLength = 3, "the first match selected")
+        Keys("key ctrl+r")
+        Check(Function() Find(Dialog("Replace"), "TextBoxX1").Text = "two", "the Replace dialog opened with it")
+    End Sub
+
+    ''' <summary>
+    ''' Job 13: after a Cancel, Replace All replaces every match, also when the replacement holds the
+    ''' search text, and reports the count; a search text that is absent is reported too.
+    ''' </summary>
+    Public Shared Sub ReplaceAllReplacesEveryMatchAndCountsThem()
+        Type("one two one")
+        Choose("Edit")
+        Choose("Replace")
+        Answer("Replace", "Cancel")
+        Check(Function() Closed("Replace"), "the dialog closed")
+        Keys("key ctrl+r")
+        Dim replace = Dialog("Replace")
+        Fill(replace, "TextBoxX1", "one")
+        Fill(replace, "TextBoxX2", "one one")
+        Press(replace, "Replace All")
+        Dim report = Dialog(" Ha finalizado Reemplazar todo")
+        Check(Function() Message(report).Contains("Encontrado y reemplazado: 2 palabra."), "the count")
+        Check(Function() Text.Text = "one one two one one", "every match replaced")
+        Press(report, "OK")
+        Fill(replace, "TextBoxX1", "six")
+        Press(replace, "Replace All")
+        Answer("Not Found", "OK")
+    End Sub
+
+    ''' <summary>Find Next goes on from one past the match start, and at the end offers to start again from the top.</summary>
+    Public Shared Sub FindNextGoesOnAndStartsAgainFromTheTop()
+        Type("aaa")
+        Keys("key ctrl+r")
+        Dim replace = Dialog("Replace")
+        Fill(replace, "TextBoxX1", "aa")
+        For Each first As Integer In {0, 1}
+            Press(replace, "Find Next")
+            Check(Function() Text.SelectionStart = first AndAlso Text.SelectionLength = 2, "the match at " & first)
+        Next
+        Press(replace, "Find Next")
+        Answer("Text Not Found", "Yes")
+        Press(replace, "Find Next")
+        Check(Function() Text.SelectionStart = 0 AndAlso Text.SelectionLength = 2, "the first match again")
+    End Sub
+
+    ''' <summary>Replace changes only a selection equal to the search text; Match Case decides what is equal.</summary>
+    Public Shared Sub ReplaceChangesOnlyTheSearchTextAsMatchCaseSays()
+        Type("One one")
+        Keys("key ctrl+r")
+        Dim replace = Dialog("Replace")
+        Fill(replace, "TextBoxX1", "one")
+        Fill(replace, "TextBoxX2", "x")
+        Dim matchCase = DirectCast(Find(replace, "CheckBoxX1"), CheckBox)
+        For Each checked In {True, False}
+            Ui(Sub() matchCase.Checked = checked)
+            Ui(Sub() Text.Select(0, 3))
+            Press(replace, "Replace")
+            Check(Function() Text.Text = If(checked, "One one", "x one"), "Replace with Match Case " & checked)
+        Next
+    End Sub
+
+    ''' <summary>Find Next needs the search text; Replace and Replace All need both fields.</summary>
+    Public Shared Sub ReplaceButtonsNeedTextInTheFields()
+        Keys("key ctrl+r")
+        Dim replace = Dialog("Replace")
+        Dim states = Function() String.Join(",", {"Button2", "Button3", "Button4"}.Select(Function(b) Find(replace, b).Enabled))
+        Check(Function() states() = "False,False,False", "all disabled at first")
+        Fill(replace, "TextBoxX1", "a")
+        Check(Function() states() = "True,False,False", "Find Next enabled")
+        Fill(replace, "TextBoxX2", "b")
+        Check(Function() states() = "True,True,True", "all enabled")
+        Fill(replace, "TextBoxX1", "")
+        Check(Function() states() = "False,False,False", "all disabled again")
+    End Sub
+
 End Class
