@@ -97,7 +97,6 @@ Public Class Form1
             ElseIf DialogResult = Windows.Forms.DialogResult.No Then
                 ' ------------------------------------------------------------------------------
                 ' OPEN 
-                savedToFile = True  'confirmation to save...
 
                 Dim myOpenDlg As OpenFileDialog = New OpenFileDialog()
 
@@ -137,7 +136,6 @@ Public Class Form1
         Else
             ' ------------------------------------------------------------------------------
             ' OPEN 
-            savedToFile = True  'confirmation to save...
 
             Dim myOpenDlg As OpenFileDialog = New OpenFileDialog()
 
@@ -253,7 +251,6 @@ Public Class Form1
             ElseIf DialogResult = Windows.Forms.DialogResult.No Then
                 ' ------------------------------------------------------------------------------
                 ' OPEN 
-                savedToFile = True  'confirmation to save...
 
                 Dim myOpenDlg As OpenFileDialog = New OpenFileDialog()
 
@@ -285,7 +282,6 @@ Public Class Form1
         Else
             ' ------------------------------------------------------------------------------
             ' OPEN 
-            savedToFile = True  'confirmation to save...
 
             Dim myOpenDlg As OpenFileDialog = New OpenFileDialog()
 

@@ -81,9 +81,10 @@ Module App
 
     ''' <summary>Types into the editor; it counts as modified, as after any typing.</summary>
     Sub Type(s As String)
+        Dim length = Ui(Function() Text.TextLength) + s.Length
         Ui(Sub() Text.Focus())
         Keys("type """ & s & """")
-        Check(Function() Text.Text.EndsWith(s), "the typed text")
+        Check(Function() Text.TextLength = length, "the typed text")
     End Sub
 
     ''' <summary>Waits for an open dialog with this title.</summary>

@@ -142,4 +142,36 @@ Public Class Jobs
         Check(Function() states() = "False,False,False", "all disabled again")
     End Sub
 
+    ''' <summary>Jobs 3 and 4: Open loads a chosen file as text and remembers it; Save then writes over it as it is.</summary>
+    Public Shared Sub OpenLoadsAFileThatSaveWritesOver()
+        Dim path = TempFile("open.txt")
+        IO.File.WriteAllText(path, "first" & vbLf & "second")
+        Choose("Open...")
+        FileName("Select Document.", path, "Open")
+        Check(Function() Text.Text = "first" & vbLf & "second" AndAlso Not Text.Modified, "the file loaded")
+        Type("!")
+        Choose("Save...")
+        Wait(Function() IO.File.ReadAllText(path) = Text.Text, "the file written over")
+    End Sub
+
+    ''' <summary>
+    ''' Open asks to save modified text first: Cancel keeps all, No goes on to the file dialog. With
+    ''' no file chosen, Save asks for a name each time and writes the text with a line break added.
+    ''' </summary>
+    Public Shared Sub OpenAsksFirstAndSaveWithoutAFileAsksForAName()
+        Type("abc")
+        Choose("Archivo > &Open...")
+        Answer("Save Document?", "Cancel")
+        Keys("key ctrl+o")
+        Answer("Save Document?", "No")
+        Answer("Select Document", "Cancel")
+        Dim path = TempFile("saved.txt")
+        Keys("key ctrl+s")
+        FileName("Save As", path, "Save")
+        Wait(Function() IO.File.Exists(path) AndAlso IO.File.ReadAllText(path) = "abc" & vbCrLf, "the text saved by PrintLine")
+        Check(Function() Text.Text = "abc" AndAlso Not Text.Modified, "the text kept, no longer modified")
+        Choose("Archivo > &Save...")
+        Answer("Save As", "Cancel")
+    End Sub
+
 End Class
