@@ -16,13 +16,20 @@ Module App
         Text = DirectCast(Find(Editor, "RichTextBox1"), RichTextBox)
     End Sub
 
-    ''' <summary>Runs on the program's UI thread and returns the result.</summary>
+    ''' <summary>Runs on the program's UI thread and returns the result; Nothing once the window has closed.</summary>
     Function Ui(Of T)(f As Func(Of T)) As T
-        Return DirectCast(Editor.Invoke(f), T)
+        Try
+            Return DirectCast(Editor.Invoke(f), T)
+        Catch ex As InvalidOperationException When Editor.IsDisposed
+            Return Nothing
+        End Try
     End Function
 
     Sub Ui(a As Action)
-        Editor.Invoke(a)
+        Ui(Function()
+               a()
+               Return True
+           End Function)
     End Sub
 
     ''' <summary>Polls until the value is there (not Nothing, not False); fails after 15 seconds.</summary>
@@ -102,7 +109,7 @@ Module App
     Sub Answer(title As String, button As String)
         Dim d = Dialog(title)
         Press(d, button)
-        Wait(Function() Ui(Function() Not d.Visible), title & " closed")
+        Wait(Function() Editor.IsDisposed OrElse Ui(Function() Not d.Visible AndAlso Not d.Modal), title & " closed")
     End Sub
 
     ''' <summary>Fills in a file dialog's name field and presses its OK button (Save or Open).</summary>

@@ -174,4 +174,168 @@ Public Class Jobs
         Answer("Save As", "Cancel")
     End Sub
 
+    ''' <summary>Job 2: New asks to save modified text: Cancel keeps it, Yes saves it and keeps it, No clears it.</summary>
+    Public Shared Sub NewAsksToSaveModifiedText()
+        Type("abc")
+        Choose("New")
+        Answer("Save Document?", "Cancel")
+        Dim path = TempFile("new.txt")
+        Keys("key ctrl+n")
+        Answer("Save Document?", "Yes")
+        FileName("Save As", path, "Save")
+        Wait(Function() IO.File.Exists(path) AndAlso IO.File.ReadAllText(path) = "abc" & vbCrLf, "the text saved first")
+        Check(Function() Text.Text = "abc", "the text kept")
+        Choose("Archivo > &New")
+        Answer("Save Document?", "No")
+        Check(Function() Text.Text = "", "the text cleared")
+    End Sub
+
+    ''' <summary>Job 5: Save As writes the text as it is, and Save then writes over the name it chose.</summary>
+    Public Shared Sub SaveAsWritesTheTextAsItIs()
+        Type("abc")
+        Dim path = TempFile("as.txt")
+        Choose("Save As...")
+        FileName("Save As...", path, "Save")
+        Wait(Function() IO.File.Exists(path) AndAlso IO.File.ReadAllText(path) = "abc", "the text written")
+        Check(Function() Not Text.Modified, "the text no longer modified")
+        Type("d")
+        Choose("Archivo > Save As...")
+        FileName("Seleccionar el documento.", path & "2", "Save")
+        Wait(Function() IO.File.Exists(path & "2") AndAlso IO.File.ReadAllText(path & "2") = "abcd", "the text written under the other name")
+    End Sub
+
+    ''' <summary>
+    ''' Job 6: Print shows the print dialog, then puts its PrintToFile value into the editor (Mono's
+    ''' dialog leaves that value off, whatever its check box says).
+    ''' </summary>
+    Public Shared Sub PrintPutsPrintToFileIntoTheEditor()
+        Type("abc")
+        Choose("Print")
+        Answer("Print", "OK")
+        Check(Function() Text.Text = "False", "PrintToFile in the editor")
+        Type("abc")
+        Keys("key ctrl+p")
+        Answer("Print", "Cancel")
+        Check(Function() Text.Text = "False", "PrintToFile in the editor after Cancel")
+    End Sub
+
+    ''' <summary>Job 7: Page Setup shows its dialog, from the File tab and from the start menu.</summary>
+    Public Shared Sub PageSetupShowsItsDialog()
+        Choose("Page Setup")
+        Answer("Page Setup", "OK")
+        Choose("Archivo > Page Setup")
+        Answer("Page Setup", "Cancel")
+    End Sub
+
+    ''' <summary>Job 8: Close offers to save modified text: Cancel keeps the window, No closes it.</summary>
+    Public Shared Sub CloseOffersToSaveModifiedText()
+        Type("abc")
+        Choose("Close")
+        Answer("Save Document?", "Cancel")
+        Check(Function() Editor.Visible AndAlso Text.Text = "abc", "the window kept")
+        Choose("Archivo > &Close")
+        Answer("Save Document?", "No")
+        Wait(Function() Editor.IsDisposed, "the window closed")
+    End Sub
+
+    ''' <summary>The window's close box offers the same: Yes saves the text first, then closes.</summary>
+    Public Shared Sub TheCloseBoxSavesOnYes()
+        Type("abc")
+        Keys("key alt+F4")
+        Answer("Save Document?", "Yes")
+        Dim path = TempFile("closed.txt")
+        FileName("Save As", path, "Save")
+        Wait(Function() Editor.IsDisposed AndAlso IO.File.ReadAllText(path) = "abc" & vbCrLf, "the text saved and the window closed")
+    End Sub
+
+    ''' <summary>Job 14: the font chosen in the font dialog applies to the whole editor.</summary>
+    Public Shared Sub FontAppliesToTheEditor()
+        Choose("Format")
+        Choose("Font")
+        Dim font = Dialog("Font")
+        Ui(Sub() All(font).OfType(Of ListBox)().First(Function(l) l.Items.Contains("20")).SelectedItem = "20")
+        Answer("Font", "OK")
+        Check(Function() Text.Font.Size = 20, "the font's size")
+    End Sub
+
+    ''' <summary>Job 15: the colour chosen in the colour dialog becomes the editor's text colour.</summary>
+    Public Shared Sub ColorAppliesToTheText()
+        Choose("Format")
+        Choose("Color")
+        Dim color = Dialog("Color")
+        ' A base colour's swatch, clicked; Mono keeps its colour in a field of the swatch.
+        Dim colorOf = Function(c As Control) DirectCast(c.GetType().GetField("internalcolor", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(c), Color)
+        Dim swatch = Ui(Function() All(color).Where(Function(c) c.GetType().Name = "SmallColorControl").First(Function(c) colorOf(c).ToArgb() = Drawing.Color.Red.ToArgb()))
+        Dim p = Ui(Function() swatch.PointToScreen(New Point(swatch.Width \ 2, swatch.Height \ 2)))
+        X("mousemove " & p.X & " " & p.Y & " click 1")
+        Answer("Color", "OK")
+        Check(Function() Text.ForeColor.ToArgb() = Drawing.Color.Red.ToArgb(), "red text")
+    End Sub
+
+    ''' <summary>Jobs 9 and 11: Undo and Redo, and Select All, from the Edit tab and their shortcuts.</summary>
+    Public Shared Sub UndoRedoAndSelectAll()
+        Type("abc")
+        Choose("Edit")
+        Choose("Undo")
+        Check(Function() Text.Text = "", "the typing undone")
+        Choose("Redo")
+        Check(Function() Text.Text = "abc", "the typing redone")
+        Keys("key ctrl+z")
+        Check(Function() Text.Text = "", "the typing undone by Ctrl+Z")
+        Type("abc")
+        Choose("Select All")
+        Check(Function() Text.SelectionLength = 3, "all selected")
+        Ui(Sub() Text.Select(1, 0))
+        Keys("key ctrl+e")
+        Check(Function() Text.SelectionLength = 3, "all selected by Ctrl+E")
+    End Sub
+
+    ''' <summary>Job 10: Cut, Copy and Paste from the Edit tab and by their shortcuts, each acting once.</summary>
+    Public Shared Sub CutCopyAndPaste()
+        ' Mono's RichTextBox ends pasted rich text with a line break of its own.
+        Dim plain = Function() Text.Text.Replace(vbLf, "")
+        Type("abc")
+        Choose("Edit")
+        Ui(Sub() Text.Select(0, 1))
+        Choose("Copy")
+        Ui(Sub() Text.Select(3, 0))
+        Keys("key ctrl+v")
+        Check(Function() plain() = "abca", "pasted once")
+        Ui(Sub() Text.Text = "abc")
+        Ui(Sub() Text.Select(0, 1))
+        Choose("Cut")
+        Check(Function() Text.Text = "bc", "cut")
+        Ui(Sub() Text.Select(0, 1))
+        Keys("key ctrl+c")
+        Ui(Sub() Text.Select(2, 0))
+        Choose("Paste")
+        Check(Function() plain() = "bcb", "the copy pasted")
+        Ui(Sub() Text.Text = "abc")
+        Ui(Sub() Text.Select(0, 2))
+        Keys("key ctrl+x")
+        Check(Function() Text.Text = "c", "cut by Ctrl+X")
+    End Sub
+
+    ''' <summary>Job 16: Time, Day, and Time and Day replace the text with the time, the MM-dd-yyyy date, or both.</summary>
+    Public Shared Sub TimeAndDayReplaceTheText()
+        Type("abc")
+        Choose("Format")
+        Dim today = Date.Now.ToString("MM-dd-yyyy")
+        Choose("Day")
+        Check(Function() Text.Text = today, "the date")
+        Dim now = Function(time As String) Math.Abs((Date.Parse(time) - Date.Now).TotalMinutes) < 1
+        Choose("Time")
+        Check(Function() now(Text.Text), "the time")
+        Choose("Time and Day")
+        Check(Function() Text.Text.EndsWith(" ---- " & today) AndAlso now(Text.Text.Replace(" ---- " & today, "")), "the time and the date")
+    End Sub
+
+    ''' <summary>Job 17: the labels count the lines and characters as the text changes.</summary>
+    Public Shared Sub LinesAndCharactersFollowTheText()
+        Type("a")
+        Keys("key Return")
+        Type("b")
+        Check(Function() Find(Editor, "Label1").Text = "Lines : 2" AndAlso Find(Editor, "Label2").Text = "Charachters : 3", "2 lines and 3 characters")
+    End Sub
+
 End Class

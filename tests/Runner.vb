@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports System.Threading
 
 ''' <summary>
 ''' Runs each test in a process of its own: PelviRel starts there as its user starts it, and the
@@ -16,7 +15,7 @@ Module Runner
             Dim child = Process.Start(New ProcessStartInfo(self, """" & Assembly.GetEntryAssembly().Location & """ " & test.Name) With {.UseShellExecute = False})
             Dim ok = child.WaitForExit(90000) AndAlso child.ExitCode = 0
             If Not child.HasExited Then child.Kill()
-            Console.WriteLine(If(ok, "PASS ", "FAIL ") & test.Name)
+            Console.WriteLine(If(ok, "PASS ", "FAIL ") & test.Name & " (" & (Date.Now - child.StartTime).TotalSeconds.ToString("0.0") & " s)")
             If ok Then passed += 1 Else failed += 1
         Next
         Console.WriteLine(passed & " passed, " & failed & " failed")
@@ -27,6 +26,9 @@ Module Runner
         Try
             App.Start()
             test.Invoke(Nothing, Nothing)
+            ' Mono's exit waits long while a dialog's modal loop still runs, so the dialogs close first.
+            Ui(Sub() Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot Editor).ToList().ForEach(Sub(f) f.Close()))
+            Wait(Function() Editor.IsDisposed OrElse Ui(Function() Application.OpenForms.Count = 1), "the dialogs closed")
             Return 0
         Catch ex As Exception
             Console.WriteLine(If(ex.InnerException, ex))
