@@ -1,6 +1,3 @@
-Option Strict On
-Option Explicit On
-
 Namespace My
 
     'The program's start: the application framework shows the main form and ends with it.
