@@ -136,10 +136,6 @@ Module App
         Return String.Join(" ", box.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) f.GetValue(box)))
     End Function
 
-    Function Closed(title As String) As Boolean
-        Return Ui(Function() Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Text = title AndAlso f.Visible))
-    End Function
-
     Function TempFile(name As String) As String
         Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "pelvirel-tests-" & Process.GetCurrentProcess().Id)
         IO.Directory.CreateDirectory(dir)

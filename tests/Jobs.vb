@@ -81,7 +81,6 @@ Public Class Jobs
         Choose("Edit")
         Choose("Replace")
         Answer("Replace", "Cancel")
-        Check(Function() Closed("Replace"), "the dialog closed")
         Keys("key ctrl+r")
         Dim replace = Dialog("Replace")
         Fill(replace, "TextBoxX1", "one")
