@@ -88,6 +88,7 @@ Public Class Form2
                 Form1.RichTextBox1.Select(intFoundAt, TextBoxX1.TextLength)
                 Form1.RichTextBox1.ScrollToCaret()
                 Form1.RichTextBox1.SelectedText = TextBoxX2.Text
+                countOccurances += 1
             Else
                 If countOccurances = 0 Then   'IF NO INSTANCE WAS EVER FOUND, 
                     MessageBox.Show("7Notepad Cannot find: " & _
@@ -101,7 +102,6 @@ Public Class Form2
 
             End If  'INTFOUNDAT <> -1?
 
-            countOccurances += 1
             Me.Text = "Find/Search y Replace - Replaced: " & countOccurances.ToString & "Word"
         Loop While intFoundAt >= 0 AndAlso Cancel = False	'Repeat Until End Of Text Or User Cancel
     End Sub

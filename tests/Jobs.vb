@@ -89,10 +89,12 @@ Public Class Jobs
         Dim report = Dialog(" Ha finalizado Reemplazar todo")
         Check(Function() Message(report).Contains("Encontrado y reemplazado: 2 palabra."), "the count")
         Check(Function() Text.Text = "one one two one one", "every match replaced")
-        Press(report, "OK")
+        Answer(" Ha finalizado Reemplazar todo", "OK")
+        Check(Function() replace.Text = "Find/Search y Replace - Replaced: 2Word", "the title counts what was replaced")
         Fill(replace, "TextBoxX1", "six")
         Press(replace, "Replace All")
         Answer("Not Found", "OK")
+        Check(Function() replace.Text = "Find/Search y Replace - Replaced: 0Word", "the title counts nothing")
     End Sub
 
     ''' <summary>Find Next goes on from one past the match start, and at the end offers to start again from the top.</summary>
