@@ -12,7 +12,11 @@ Module Runner
         Dim passed = 0, failed = 0
         Dim self = Process.GetCurrentProcess().MainModule.FileName
         For Each test In tests.Where(Function(t) args.Length = 0 OrElse args.Contains(t.Name))
-            Dim child = Process.Start(New ProcessStartInfo(self, """" & Assembly.GetEntryAssembly().Location & """ " & test.Name) With {.UseShellExecute = False})
+            Dim start As New ProcessStartInfo(self, """" & Assembly.GetEntryAssembly().Location & """ " & test.Name) With {.UseShellExecute = False}
+            ' A new home for each test: Mono's file dialogs remember their last folder there (~/.mono), and
+            ' when that folder is gone they fall back to ~/Desktop and refuse every name while it is missing.
+            start.EnvironmentVariables("HOME") = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "pelvirel-home-" & Guid.NewGuid().ToString("N"))).FullName
+            Dim child = Process.Start(start)
             Dim ok = child.WaitForExit(90000) AndAlso child.ExitCode = 0
             If Not child.HasExited Then child.Kill()
             Console.WriteLine(If(ok, "PASS ", "FAIL ") & test.Name & " (" & (Date.Now - child.StartTime).TotalSeconds.ToString("0.0") & " s)")
