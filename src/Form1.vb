@@ -16,11 +16,10 @@ Public Class Form1
                 '*******************************************************************************************************
                 ' save file 
                 SaveFileDialog1.Filter = "txt (*.txt|*.txt"
-                SaveFileDialog1.ShowDialog()
                 ' SaveFileDialog1 is a form field, so FileName keeps the last name chosen through
-                ' it. The write depends only on FileName being non-empty here, not on the dialog's
-                ' return value.
-                If SaveFileDialog1.FileName <> "" Then
+                ' it, also after Cancel. The write therefore depends on the dialog's return value,
+                ' and Cancel there keeps the form open with the text unsaved.
+                If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     ' File number 1 is shared by every FileOpen in this form, so FileClose(1) must
                     ' run before any other path opens it again. OpenMode.Output creates the file
                     ' or empties an existing one.
@@ -31,6 +30,8 @@ Public Class Form1
                     PrintLine(1, RichTextBox1.Text)        'Write the contents of the RichTextBox to the file
                     FileClose(1)        'Close the file for output
 
+                Else
+                    e.Cancel = True
                 End If
                 '*******************************************************************************************************
             ElseIf DialogResult = Windows.Forms.DialogResult.No Then
@@ -47,8 +48,8 @@ Public Class Form1
     End Sub
 
     Private Sub ButtonItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem2.Click
-        ' Same steps as ButtonItem10_Click. After Yes the text stays in the box, and only No
-        ' clears it. Cancel leaves the text and the flags as they were.
+        ' Same steps as ButtonItem10_Click. After Yes the box is cleared once the text is saved,
+        ' and No clears it at once. Cancel leaves the text and the flags as they were.
         If RichTextBox1.Modified Then
 
             DialogResult = MessageBox.Show("The document has been modified.Dou you Want to save now?", "Save Document?", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
@@ -57,11 +58,11 @@ Public Class Form1
                 '*******************************************************************************************************
                 ' save file 
                 SaveFileDialog1.Filter = "txt (*.txt|*.txt"
-                SaveFileDialog1.ShowDialog()
-                If SaveFileDialog1.FileName <> "" Then
+                If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)        'Open the file for output
                     PrintLine(1, RichTextBox1.Text)        'Write the contents of the RichTextBox to the file
                     FileClose(1)        'Close the file for output
+                    RichTextBox1.Clear()        'Clear the contents of the buffer once they are saved
 
                 End If
                 '*******************************************************************************************************
@@ -85,8 +86,7 @@ Public Class Form1
                 '*******************************************************************************************************
                 ' save file 
                 SaveFileDialog1.Filter = "txt (*.txt|*.txt"
-                SaveFileDialog1.ShowDialog()
-                If SaveFileDialog1.FileName <> "" Then
+                If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)        'Open the file for output
                     PrintLine(1, RichTextBox1.Text)        'Write the contents of the RichTextBox to the file
                     FileClose(1)        'Close the file for output
@@ -183,14 +183,13 @@ Public Class Form1
             ' This path sets neither savedFilename nor savedToFile, so the next Save asks for a
             ' name again.
             SaveFileDialog1.Filter = "txt (*.txt|*.txt"
-            SaveFileDialog1.ShowDialog()
-            If SaveFileDialog1.FileName <> "" Then
+            If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)        'Open the file for output
                 PrintLine(1, RichTextBox1.Text)        'Write the contents of the RichTextBox to the file
                 FileClose(1)        'Close the file for output
+                RichTextBox1.Modified = False
 
             End If
-            RichTextBox1.Modified = False
         End If
         '**********************************************************************************************************************
     End Sub
@@ -239,8 +238,7 @@ Public Class Form1
                 '*******************************************************************************************************
                 ' save file 
                 SaveFileDialog1.Filter = "txt (*.txt|*.txt"
-                SaveFileDialog1.ShowDialog()
-                If SaveFileDialog1.FileName <> "" Then
+                If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)        'Open the file for output
                     PrintLine(1, RichTextBox1.Text)        'Write the contents of the RichTextBox to the file
                     FileClose(1)        'Close the file for output
@@ -368,11 +366,11 @@ Public Class Form1
                 '*******************************************************************************************************
                 ' save file 
                 SaveFileDialog1.Filter = "txt (*.txt|*.txt"
-                SaveFileDialog1.ShowDialog()
-                If SaveFileDialog1.FileName <> "" Then
+                If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)        'Open the file for output
                     PrintLine(1, RichTextBox1.Text)        'Write the contents of the RichTextBox to the file
                     FileClose(1)        'Close the file for output
+                    RichTextBox1.Clear()        'Clear the contents of the buffer once they are saved
 
                 End If
                 '*******************************************************************************************************
@@ -401,14 +399,13 @@ Public Class Form1
             sw.Dispose()
         Else
             SaveFileDialog1.Filter = "txt (*.txt|*.txt"
-            SaveFileDialog1.ShowDialog()
-            If SaveFileDialog1.FileName <> "" Then
+            If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)        'Open the file for output
                 PrintLine(1, RichTextBox1.Text)        'Write the contents of the RichTextBox to the file
                 FileClose(1)        'Close the file for output
+                RichTextBox1.Modified = False
 
             End If
-            RichTextBox1.Modified = False
         End If
         '******************************************************************************************************************
     End Sub

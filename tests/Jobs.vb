@@ -157,7 +157,8 @@ Public Class Jobs
 
     ''' <summary>
     ''' Open asks to save modified text first: Cancel keeps all, No goes on to the file dialog. With
-    ''' no file chosen, Save asks for a name each time and writes the text with a line break added.
+    ''' no file chosen, Save asks for a name each time and writes the text with a line break added;
+    ''' Cancel there writes nothing.
     ''' </summary>
     Public Shared Sub OpenAsksFirstAndSaveWithoutAFileAsksForAName()
         Type("abc")
@@ -171,11 +172,13 @@ Public Class Jobs
         FileName("Save As", path, "Save")
         Wait(Function() IO.File.Exists(path) AndAlso IO.File.ReadAllText(path) = "abc" & vbCrLf, "the text saved by PrintLine")
         Check(Function() Text.Text = "abc" AndAlso Not Text.Modified, "the text kept, no longer modified")
+        Type("d")
         Choose("Archivo > &Save...")
         Answer("Save As", "Cancel")
+        Check(Function() Text.Modified AndAlso IO.File.ReadAllText(path) = "abc" & vbCrLf, "Cancel writes nothing, the text still modified")
     End Sub
 
-    ''' <summary>Job 2: New asks to save modified text: Cancel keeps it, Yes saves it and keeps it, No clears it.</summary>
+    ''' <summary>Job 2: New asks to save modified text: Cancel keeps it, Yes saves it and clears it, No clears it.</summary>
     Public Shared Sub NewAsksToSaveModifiedText()
         Type("abc")
         Choose("New")
@@ -185,7 +188,8 @@ Public Class Jobs
         Answer("Save Document?", "Yes")
         FileName("Save As", path, "Save")
         Wait(Function() IO.File.Exists(path) AndAlso IO.File.ReadAllText(path) = "abc" & vbCrLf, "the text saved first")
-        Check(Function() Text.Text = "abc", "the text kept")
+        Check(Function() Text.Text = "" AndAlso Not Text.Modified, "then cleared")
+        Type("abc")
         Choose("Archivo > &New")
         Answer("Save Document?", "No")
         Check(Function() Text.Text = "", "the text cleared")
@@ -239,9 +243,16 @@ Public Class Jobs
         Wait(Function() Editor.IsDisposed, "the window closed")
     End Sub
 
-    ''' <summary>The window's close box offers the same: Yes saves the text first, then closes.</summary>
+    ''' <summary>
+    ''' The window's close box offers the same: Yes saves the text first, then closes; Cancel in the
+    ''' save dialog keeps the window.
+    ''' </summary>
     Public Shared Sub TheCloseBoxSavesOnYes()
         Type("abc")
+        Keys("key alt+F4")
+        Answer("Save Document?", "Yes")
+        Answer("Save As", "Cancel")
+        Check(Function() Editor.Visible AndAlso Text.Modified, "the window kept, the text unsaved")
         Keys("key alt+F4")
         Answer("Save Document?", "Yes")
         Dim path = TempFile("closed.txt")
