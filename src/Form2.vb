@@ -22,6 +22,14 @@ Public Class Form2
     'Find Next
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
+            'KEEP CURSOR POSITION FROM OVERRUNING END OF TEXTBOX
+            If cursorPosition > Form1.RichTextBox1.TextLength Then
+                ' IndexOf throws when the start index is past the end of the text, which can
+                ' happen if the editor text was shortened since the last search.
+                ' So this check comes before the search.
+                cursorPosition = Form1.RichTextBox1.TextLength
+            End If
+
             'Recover 'Index Of' From Cursor Position
             Dim FoundIndex As Integer = Form1.RichTextBox1.Text.IndexOf(TextBoxX1.Text, cursorPosition, _
                                                        strCompare)     'FIND NEXT INSTANCE OF THE SEARCH STRING
@@ -44,13 +52,6 @@ Public Class Form2
                     cursorPosition = 0
                     Form1.RichTextBox1.SelectionStart = 0
                 End If
-            End If
-
-            'KEEP CURSOR POSITION FROM OVERRUNING END OF TEXTBOX
-            If cursorPosition > Form1.RichTextBox1.TextLength Then
-                ' IndexOf throws when the start index is past the end of the text, which can
-                ' happen if the editor text was shortened since the last search.
-                cursorPosition = Form1.RichTextBox1.TextLength
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, ex.Source, MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -97,7 +97,10 @@ Public Class Jobs
         Check(Function() replace.Text = "Find/Search y Replace - Replaced: 0Word", "the title counts nothing")
     End Sub
 
-    ''' <summary>Find Next goes on from one past the match start, and at the end offers to start again from the top.</summary>
+    ''' <summary>
+    ''' Find Next goes on from one past the match start, and at the end offers to start again from the
+    ''' top; in a text shortened since, it searches again instead of failing.
+    ''' </summary>
     Public Shared Sub FindNextGoesOnAndStartsAgainFromTheTop()
         Type("aaa")
         Keys("key ctrl+r")
@@ -111,6 +114,13 @@ Public Class Jobs
         Answer("Text Not Found", "Yes")
         Press(replace, "Find Next")
         Check(Function() Text.SelectionStart = 0 AndAlso Text.SelectionLength = 2, "the first match again")
+        Answer("Replace", "Cancel")
+        Ui(Sub() Text.Text = "")
+        Keys("key ctrl+r")
+        replace = Dialog("Replace")
+        Fill(replace, "TextBoxX1", "a")
+        Press(replace, "Find Next")
+        Answer("Text Not Found", "No")
     End Sub
 
     ''' <summary>Replace changes only a selection equal to the search text; Match Case decides what is equal.</summary>
