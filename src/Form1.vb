@@ -223,10 +223,10 @@ Public Class Form1
         Dim myPrinterDialog As New PrintDialog()
         Try
             myPrinterDialog.ShowDialog()
-            RichTextBox1.Text = myPrinterDialog.PrintToFile
+            PrintDocument1.PrinterSettings.PrintToFile = myPrinterDialog.PrintToFile
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, ex.Source, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -463,21 +463,21 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Assigning Text replaces all content rather than inserting at the caret. TimeOfDay carries no
-    ''' date part, so its string form shows only the time.
+    ''' Assigning SelectedText puts the time at the caret, in place of any selection. TimeOfDay
+    ''' carries no date part, so its string form shows only the time.
     ''' </summary>
     Private Sub ButtonItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem33.Click
         'Put the time into the buffer
-        RichTextBox1.Text = TimeOfDay
+        RichTextBox1.SelectedText = TimeOfDay
     End Sub
 
     ''' <summary>
-    ''' DateString always has the MM-dd-yyyy form, whatever the regional settings. The whole buffer
-    ''' is replaced.
+    ''' DateString always has the MM-dd-yyyy form, whatever the regional settings. It goes in at
+    ''' the caret, in place of any selection.
     ''' </summary>
     Private Sub ButtonItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem36.Click
         'Put the date into the buffer
-        RichTextBox1.Text = DateString
+        RichTextBox1.SelectedText = DateString
     End Sub
 
     Private Sub ButtonItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem35.Click
@@ -538,10 +538,10 @@ Public Class Form1
         Dim myPrinterDialog As New PrintDialog()
         Try
             myPrinterDialog.ShowDialog()
-            RichTextBox1.Text = myPrinterDialog.PrintToFile
+            PrintDocument1.PrinterSettings.PrintToFile = myPrinterDialog.PrintToFile
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, ex.Source, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -588,7 +588,7 @@ Public Class Form1
     ''' </summary>
     Private Sub ButtonItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem29.Click
         'Put the time and date into the buffer
-        RichTextBox1.Text = TimeOfDay & " ---- " & DateString
+        RichTextBox1.SelectedText = TimeOfDay & " ---- " & DateString
     End Sub
 
     ''' <summary>

@@ -219,19 +219,15 @@ Public Class Jobs
         Wait(Function() IO.File.Exists(path & "2") AndAlso IO.File.ReadAllText(path & "2") = "abcd", "the text written under the other name")
     End Sub
 
-    ''' <summary>
-    ''' Job 6: Print shows the print dialog, then puts its PrintToFile value into the editor (Mono's
-    ''' dialog leaves that value off, whatever its check box says).
-    ''' </summary>
-    Public Shared Sub PrintPutsPrintToFileIntoTheEditor()
+    ''' <summary>Job 6: Print shows the print dialog and leaves the text as it is, after OK and after Cancel.</summary>
+    Public Shared Sub PrintShowsItsDialogAndLeavesTheText()
         Type("abc")
         Choose("Print")
         Answer("Print", "OK")
-        Check(Function() Text.Text = "False", "PrintToFile in the editor")
-        Type("abc")
+        Check(Function() Text.Text = "abc", "the text kept after OK")
         Keys("key ctrl+p")
         Answer("Print", "Cancel")
-        Check(Function() Text.Text = "False", "PrintToFile in the editor after Cancel")
+        Check(Function() Text.Text = "abc", "the text kept after Cancel")
     End Sub
 
     ''' <summary>Job 7: Page Setup shows its dialog, from the File tab and from the start menu.</summary>
@@ -338,18 +334,20 @@ Public Class Jobs
         Check(Function() Text.Text = "c", "cut by Ctrl+X")
     End Sub
 
-    ''' <summary>Job 16: Time, Day, and Time and Day replace the text with the time, the MM-dd-yyyy date, or both.</summary>
-    Public Shared Sub TimeAndDayReplaceTheText()
-        Type("abc")
+    ''' <summary>Job 16: Time, Day, and Time and Day put the time, the MM-dd-yyyy date, or both at the caret.</summary>
+    Public Shared Sub TimeAndDayGoInAtTheCaret()
+        Type("abc ")
         Choose("Format")
         Dim today = Date.Now.ToString("MM-dd-yyyy")
         Choose("Day")
-        Check(Function() Text.Text = today, "the date")
+        Check(Function() Text.Text = "abc " & today, "the date after the text")
         Dim now = Function(time As String) Math.Abs((Date.Parse(time) - Date.Now).TotalMinutes) < 1
-        Choose("Time")
-        Check(Function() now(Text.Text), "the time")
         Choose("Time and Day")
-        Check(Function() Text.Text.EndsWith(" ---- " & today) AndAlso now(Text.Text.Replace(" ---- " & today, "")), "the time and the date")
+        Check(Function() Text.Text.StartsWith("abc " & today) AndAlso Text.Text.EndsWith(" ---- " & today) AndAlso now(Text.Text.Substring(14).Replace(" ---- " & today, "")), "the time and the date after it")
+        Dim rest = Ui(Function() Text.Text.Substring(4))
+        Ui(Sub() Text.Select(0, 4))
+        Choose("Time")
+        Check(Function() Text.Text.EndsWith(rest) AndAlso now(Text.Text.Substring(0, Text.TextLength - rest.Length)), "the time in place of the selection")
     End Sub
 
     ''' <summary>Job 17: the labels count the lines and characters as the text changes.</summary>
