@@ -198,9 +198,7 @@ Public Class Form1
         Try
 
             ' A new PageSettings object is passed each time the dialog opens.
-            Dim pageSit As New System.Drawing.Printing.PageSettings
-
-            PageSetupDialog1.PageSettings = pageSit
+            PageSetupDialog1.PageSettings = New System.Drawing.Printing.PageSettings
             PageSetupDialog1.Document = PrintDocument1
 
             PageSetupDialog1.ShowDialog(Me)
@@ -437,10 +435,9 @@ Public Class Form1
             ' InputBox returns an empty string on Cancel. IndexOf finds an empty string at 0, so
             ' the selection collapses to the start of the text.
             searchString = InputBox("Type you want to search.", "Search...")        'Get the search string from the user
-            Dim bufferString As String = RichTextBox1.Text  'Load the contents of the richtextbox into a string
             ' IndexOf with a string argument is case-sensitive and follows the current culture.
             ' The search always starts at 0, so repeating Find selects the same first match.
-            startIndex = bufferString.IndexOf(searchString, 0)        'Find the search string
+            startIndex = RichTextBox1.Text.IndexOf(searchString, 0)        'Find the search string
             If startIndex > -1 Then
                 RichTextBox1.SelectionStart = startIndex
                 RichTextBox1.SelectionLength = searchString.Length
@@ -549,9 +546,7 @@ Public Class Form1
     Private Sub ButtonItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem15.Click
         Try
 
-            Dim pageSit As New System.Drawing.Printing.PageSettings
-
-            PageSetupDialog1.PageSettings = pageSit
+            PageSetupDialog1.PageSettings = New System.Drawing.Printing.PageSettings
             PageSetupDialog1.Document = PrintDocument1
 
             PageSetupDialog1.ShowDialog(Me)
