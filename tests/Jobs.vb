@@ -1,7 +1,7 @@
-''' <summary>One test for each job of PelviRel (../shared/JOBS.md), then the rules that the jobs rest on.</summary>
+''' <summary>One test for each job of PelviRel, then the rules that the jobs rest on.</summary>
 Public Class Jobs
 
-    ''' <summary>Job 1, and the ribbon's three ways in: a tab's button, a start-menu entry, a shortcut.</summary>
+    ''' <summary>The start, and the ribbon's three ways in: a tab's button, a start-menu entry, a shortcut.</summary>
     Public Shared Sub StartShowsTheEditorWithItsRibbon()
         Check(Function() Editor.Text = "PelviRel" AndAlso Application.OpenForms(0) Is Editor, "the main window titled PelviRel")
         Dim ribbon = Find(Editor, "RibbonControl1")
@@ -17,7 +17,7 @@ Public Class Jobs
         Answer("Search...", "Cancel")
     End Sub
 
-    ''' <summary>Job 18: the About box shows its image, is dragged by its panel, and Ok closes it.</summary>
+    ''' <summary>The About box shows its image, is dragged by its panel, and Ok closes it.</summary>
     Public Shared Sub AboutShowsItsImageMovesByItsPanelAndOkCloses()
         Choose("Archivo > &About PelviRel.INC")
         Dim about = Dialog("About PelviRel")
@@ -33,7 +33,7 @@ Public Class Jobs
         Check(Function() Not about.Visible, "the About box closed")
     End Sub
 
-    ''' <summary>Job 19: a right-click in the editor shows ContextMenu1; its items act on the editor's text.</summary>
+    ''' <summary>A right-click in the editor shows ContextMenu1; its items act on the editor's text.</summary>
     Public Shared Sub RightClickMenuActsOnTheEditor()
         Type("abc")
         Dim menu = Ui(Function() Text.ContextMenu)
@@ -58,7 +58,7 @@ Public Class Jobs
         Check(Function() Text.Text.TrimEnd() = "abc", "the selection cut")
     End Sub
 
-    ''' <summary>Job 12: Find selects the first match and keeps its text for Replace; absent text selects nothing.</summary>
+    ''' <summary>Find selects the first match and keeps its text for Replace; absent text selects nothing.</summary>
     Public Shared Sub FindSelectsTheFirstMatchForReplace()
         Type("one two two")
         Choose("Edit")
@@ -73,7 +73,7 @@ Public Class Jobs
     End Sub
 
     ''' <summary>
-    ''' Job 13: after a Cancel, Replace All replaces every match, also when the replacement holds the
+    ''' After a Cancel, Replace All replaces every match, also when the replacement holds the
     ''' search text, and reports the count; a search text that is absent is reported too.
     ''' </summary>
     Public Shared Sub ReplaceAllReplacesEveryMatchAndCountsThem()
@@ -153,7 +153,7 @@ Public Class Jobs
         Check(Function() states() = "False,False,False", "all disabled again")
     End Sub
 
-    ''' <summary>Jobs 3 and 4: Open loads a chosen file as text and remembers it; Save then writes over it as it is.</summary>
+    ''' <summary>Open loads a chosen file as text and remembers it; Save then writes over it as it is.</summary>
     Public Shared Sub OpenLoadsAFileThatSaveWritesOver()
         Dim path = TempFile("open.txt")
         IO.File.WriteAllText(path, "first" & vbLf & "second")
@@ -188,7 +188,7 @@ Public Class Jobs
         Check(Function() Text.Modified AndAlso IO.File.ReadAllText(path) = "abc" & vbCrLf, "Cancel writes nothing, the text still modified")
     End Sub
 
-    ''' <summary>Job 2: New asks to save modified text: Cancel keeps it, Yes saves it and clears it, No clears it.</summary>
+    ''' <summary>New asks to save modified text: Cancel keeps it, Yes saves it and clears it, No clears it.</summary>
     Public Shared Sub NewAsksToSaveModifiedText()
         Type("abc")
         Choose("New")
@@ -205,7 +205,7 @@ Public Class Jobs
         Check(Function() Text.Text = "", "the text cleared")
     End Sub
 
-    ''' <summary>Job 5: Save As writes the text as it is, and Save then writes over the name it chose.</summary>
+    ''' <summary>Save As writes the text as it is, and Save then writes over the name it chose.</summary>
     Public Shared Sub SaveAsWritesTheTextAsItIs()
         Type("abc")
         Dim path = TempFile("as.txt")
@@ -219,7 +219,7 @@ Public Class Jobs
         Wait(Function() IO.File.Exists(path & "2") AndAlso IO.File.ReadAllText(path & "2") = "abcd", "the text written under the other name")
     End Sub
 
-    ''' <summary>Job 6: Print shows the print dialog and leaves the text as it is, after OK and after Cancel.</summary>
+    ''' <summary>Print shows the print dialog and leaves the text as it is, after OK and after Cancel.</summary>
     Public Shared Sub PrintShowsItsDialogAndLeavesTheText()
         Type("abc")
         Choose("Print")
@@ -230,7 +230,7 @@ Public Class Jobs
         Check(Function() Text.Text = "abc", "the text kept after Cancel")
     End Sub
 
-    ''' <summary>Job 7: Page Setup shows its dialog, from the File tab and from the start menu.</summary>
+    ''' <summary>Page Setup shows its dialog, from the File tab and from the start menu.</summary>
     Public Shared Sub PageSetupShowsItsDialog()
         Choose("Page Setup")
         Answer("Page Setup", "OK")
@@ -238,7 +238,7 @@ Public Class Jobs
         Answer("Page Setup", "Cancel")
     End Sub
 
-    ''' <summary>Job 8: Close offers to save modified text: Cancel keeps the window, No closes it.</summary>
+    ''' <summary>Close offers to save modified text: Cancel keeps the window, No closes it.</summary>
     Public Shared Sub CloseOffersToSaveModifiedText()
         Type("abc")
         Choose("Close")
@@ -266,7 +266,7 @@ Public Class Jobs
         Wait(Function() Editor.IsDisposed AndAlso IO.File.ReadAllText(path) = "abc" & vbCrLf, "the text saved and the window closed")
     End Sub
 
-    ''' <summary>Job 14: the font chosen in the font dialog applies to the whole editor.</summary>
+    ''' <summary>The font chosen in the font dialog applies to the whole editor.</summary>
     Public Shared Sub FontAppliesToTheEditor()
         Choose("Format")
         Choose("Font")
@@ -276,7 +276,7 @@ Public Class Jobs
         Check(Function() Text.Font.Size = 20, "the font's size")
     End Sub
 
-    ''' <summary>Job 15: the colour chosen in the colour dialog becomes the editor's text colour.</summary>
+    ''' <summary>The colour chosen in the colour dialog becomes the editor's text colour.</summary>
     Public Shared Sub ColorAppliesToTheText()
         Choose("Format")
         Choose("Color")
@@ -290,7 +290,7 @@ Public Class Jobs
         Check(Function() Text.ForeColor.ToArgb() = Drawing.Color.Red.ToArgb(), "red text")
     End Sub
 
-    ''' <summary>Jobs 9 and 11: Undo and Redo, and Select All, from the Edit tab and their shortcuts.</summary>
+    ''' <summary>Undo and Redo, and Select All, from the Edit tab and their shortcuts.</summary>
     Public Shared Sub UndoRedoAndSelectAll()
         Type("abc")
         Choose("Edit")
@@ -308,7 +308,7 @@ Public Class Jobs
         Check(Function() Text.SelectionLength = 3, "all selected by Ctrl+E")
     End Sub
 
-    ''' <summary>Job 10: Cut, Copy and Paste from the Edit tab and by their shortcuts, each acting once.</summary>
+    ''' <summary>Cut, Copy and Paste from the Edit tab and by their shortcuts, each acting once.</summary>
     Public Shared Sub CutCopyAndPaste()
         ' Mono's RichTextBox ends pasted rich text with a line break of its own.
         Dim plain = Function() Text.Text.Replace(vbLf, "")
@@ -334,7 +334,7 @@ Public Class Jobs
         Check(Function() Text.Text = "c", "cut by Ctrl+X")
     End Sub
 
-    ''' <summary>Job 16: Time, Day, and Time and Day put the time, the MM-dd-yyyy date, or both at the caret.</summary>
+    ''' <summary>Time, Day, and Time and Day put the time, the MM-dd-yyyy date, or both at the caret.</summary>
     Public Shared Sub TimeAndDayGoInAtTheCaret()
         Type("abc ")
         Choose("Format")
@@ -350,7 +350,7 @@ Public Class Jobs
         Check(Function() Text.Text.EndsWith(rest) AndAlso now(Text.Text.Substring(0, Text.TextLength - rest.Length)), "the time in place of the selection")
     End Sub
 
-    ''' <summary>Job 17: the labels count the lines and characters as the text changes.</summary>
+    ''' <summary>The labels count the lines and characters as the text changes.</summary>
     Public Shared Sub LinesAndCharactersFollowTheText()
         Type("a")
         Keys("key Return")
